@@ -1,7 +1,7 @@
 Public Class UtilitiesTests
 
     <Fact>
-    Public Sub SaveToDiskWritesTheFirstMatchingResourceAndNothingWithoutAMatch()
+    Public Sub SaveToDiskWritesTheMatchingResourceAndNothingWithoutAMatch()
         Dim expected() As Byte
         Using s = GetType(DFUGUI.AboutBox).Assembly.GetManifestResourceStream("DFUGUI.AboutBox.resources"),
               m = New System.IO.MemoryStream()
