@@ -1,5 +1,5 @@
 Public NotInheritable Class AboutBox
-    Private Sub AboutBox1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub AboutBox_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Set the title of the form.
         Dim applicationTitle As String
         ' An empty Title falls back to the assembly name.
